@@ -1,0 +1,6 @@
+''' <summary>
+''' No constructor needed: DesignerGenerated forms call InitializeComponent automatically.
+''' </summary>
+Public Class Спасибо
+
+End Class
