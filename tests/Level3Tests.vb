@@ -14,6 +14,14 @@ Public Class Level3Tests
         Pump()
     End Sub
 
+    ' Creates and shows the maze as the program does.
+    Private Shared Function ShownLevel3() As Level3
+        Dim form As New Level3()
+        form.Show()
+        Pump()
+        Return form
+    End Function
+
     Private Shared Function StartOf(ByVal form As Level3) As Point
         Dim start As Point = form.Controls("Panel1").Location
         start.Offset(10, 10)
@@ -26,12 +34,11 @@ Public Class Level3Tests
 
     <Fact>
     Public Sub Start_PutsCursorOnStartSquareClearOfWalls()
-        Using form As New Level3()
-            form.Show()
-            Pump()
+        Using form As Level3 = ShownLevel3()
             Assert.Equal(StartOf(form), Cursor.Position)
-            Assert.Equal(15, Walls(form.Controls("Panel1")).Count())
-            For Each wall As Control In Walls(form.Controls("Panel1"))
+            Dim mazeWalls As IEnumerable(Of Control) = Walls(form.Controls("Panel1"))
+            Assert.Equal(15, mazeWalls.Count())
+            For Each wall As Control In mazeWalls
                 Assert.False(wall.RectangleToScreen(wall.ClientRectangle).Contains(Cursor.Position), wall.Name)
             Next
         End Using
@@ -39,9 +46,7 @@ Public Class Level3Tests
 
     <Fact>
     Public Sub Walls_SendCursorBackToStart()
-        Using form As New Level3()
-            form.Show()
-            Pump()
+        Using form As Level3 = ShownLevel3()
             Dim panel As Control = form.Controls("Panel1")
             Dim floor As New Point(10, 45)
             MoveTo(panel, floor)
@@ -62,9 +67,7 @@ Public Class Level3Tests
 
     <Fact>
     Public Sub Finish_OpensThanksWindow()
-        Using form As New Level3()
-            form.Show()
-            Pump()
+        Using form As Level3 = ShownLevel3()
             CType(form.Controls("Panel1").Controls("Button1"), Button).PerformClick()
             Pump()
             Dim thanks As Form = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(f) TypeOf f Is Спасибо)
